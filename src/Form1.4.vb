@@ -167,9 +167,9 @@ Partial Friend Class Form1
                 txtTSpec.Text = ""
                 txtCache.Text = "2x512Kb"
             End If
-            ' This is the only Brisbane entry with the unlocked multiplier. It is written without
-            ' the space used in the Windsor "6400+ BE" item.
-            If ComboBrisbane.SelectedItem = "5000+BE" Then
+            ' This is the only Brisbane entry with the unlocked multiplier. It is written with the
+            ' space of the list item, as in the Windsor "6400+ BE" item.
+            If ComboBrisbane.SelectedItem = "5000+ BE" Then
                 txtAMDTakt.Text = "2600"
                 txtAMDMulti.Text = "13"
                 txtHerstellungsprozess.Text = "65nm"
@@ -229,7 +229,7 @@ Partial Friend Class Form1
             ' clock just set. If no model string matched, it keeps whatever clock the box already
             ' showed.
             Standardtakt = txtAMDTakt.Text
-            ' BE is set only by the "5000+BE" branch. It is cleared here at once, so the next
+            ' BE is set only by the "5000+ BE" branch. It is cleared here at once, so the next
             ' model picked hides the multiplier controls again. Without the reset, every later
             ' pick would keep them visible.
             If BE = 1 Then
