@@ -6,6 +6,7 @@ Public Class StartTests
     <Fact>
     Sub StartShowsWelcomeBoxThenForm1DefaultInstanceInEnglishIntelMode()
         Dim isDefaultInstance As Boolean, label As String = Nothing, intelMode As Boolean
+        CloseWindows()
         CloseNextBox()
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick,

@@ -35,12 +35,17 @@ Friend Module Ui
     ''' A new main window, shown as the program shows it, with its welcome box closed.
     ''' </summary>
     Function MainWindow() As Form1
-        WindowsApplication1.My.MyProject.Forms.TDPForm = Nothing
-        WindowsApplication1.My.MyProject.Forms.Form1 = Nothing
+        CloseWindows()
         CloseNextBox()
         WindowsApplication1.My.MyProject.Forms.Form1.Show()
         Return WindowsApplication1.My.MyProject.Forms.Form1
     End Function
+
+    ''' <summary>Disposes the windows that an earlier test left open.</summary>
+    Sub CloseWindows()
+        WindowsApplication1.My.MyProject.Forms.TDPForm = Nothing
+        WindowsApplication1.My.MyProject.Forms.Form1 = Nothing
+    End Sub
 
     ''' <summary>Types text into a box one character at a time, replacing what it held.</summary>
     Sub TypeInto(box As TextBox, text As String)
