@@ -102,6 +102,7 @@ Partial Friend Class Form1
     Private Sub RMulti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RMulti.Click
         ' CDec keeps half multipliers. CInt rounds the FSB to a whole number, with ties going to
         ' the even value. Example: 9.5 × 200 = 1900.
+        If Not IsNumeric(Multi.Text) OrElse Not IsNumeric(FSB.Text) Then Exit Sub
         MultiL = CDec(Multi.Text)
         FSBL = CInt(FSB.Text)
 

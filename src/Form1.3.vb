@@ -138,10 +138,11 @@ Partial Class Form1
     End Sub
 
     ''' <summary>
-    ''' Reference clock = core clock / multiplier, for example 2600 / 13 = 200. The multiplier must
-    ''' be a non-zero number, and both boxes must hold numbers for the conversion.
+    ''' Reference clock = core clock / multiplier, for example 2600 / 13 = 200. It does nothing
+    ''' until both boxes hold numbers and the multiplier is not zero.
     ''' </summary>
     Private Sub VonTakt()       'AMD Takt Button
+        If Not IsNumeric(txtAMDTakt.Text) OrElse Not IsNumeric(txtAMDMulti.Text) OrElse CDec(txtAMDMulti.Text) = 0 Then Exit Sub
         IntAMDTakt = txtAMDTakt.Text
         IntAMDMulti = txtAMDMulti.Text
         IntAMDRF = IntAMDTakt / IntAMDMulti
@@ -151,10 +152,11 @@ Partial Class Form1
     End Sub
 
     ''' <summary>
-    ''' Reads the reference clock box too, so that box must hold a number. Core clock = reference *
-    ''' multiplier, for example 200 * 13 = 2600.
+    ''' Reads the reference clock box too, and does nothing until both boxes hold numbers. Core
+    ''' clock = reference * multiplier, for example 200 * 13 = 2600.
     ''' </summary>
     Private Sub VonMulti()      'AMD Multi Button
+        If Not IsNumeric(txtAMDReferenz.Text) OrElse Not IsNumeric(txtAMDMulti.Text) Then Exit Sub
         IntAMDRF = txtAMDReferenz.Text
         IntAMDMulti = txtAMDMulti.Text
         IntAMDTakt = IntAMDRF * IntAMDMulti
@@ -168,6 +170,7 @@ Partial Class Form1
     ''' from it.
     ''' </summary>
     Private Sub VonRF()         'AMD RF Button
+        If Not IsNumeric(txtAMDReferenz.Text) OrElse Not IsNumeric(txtAMDMulti.Text) Then Exit Sub
         IntAMDRF = txtAMDReferenz.Text
         IntAMDMulti = txtAMDMulti.Text
         IntAMDTakt = IntAMDRF * IntAMDMulti

@@ -616,11 +616,11 @@ Partial Class Form1
     End Sub
     ''' <summary>
     ''' Recomputes bus speed from clock and multiplier, then derives FSBQ and adjusts the RAM
-    ''' divider. It is also the last step of RFSB_Click and of the model selection. Takt and Multi
-    ''' must hold numbers, and Multi must not be zero; empty or non-numeric text makes the
-    ''' conversion throw.
+    ''' divider. It is also the last step of RFSB_Click and of the model selection. It does nothing
+    ''' until Takt and Multi hold numbers and Multi is not zero.
     ''' </summary>
     Public Sub RTakt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RTakt.Click
+        If Not IsNumeric(Takt.Text) OrElse Not IsNumeric(Multi.Text) OrElse CDec(Multi.Text) = 0 Then Exit Sub
 
         TaktL = (Takt.Text)
         MultiL = (Multi.Text)
@@ -639,7 +639,8 @@ Partial Class Form1
     ''' </summary>
     Public Sub RFSB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RFSB.Click
 
-        TaktL = Takt.Text
+        If Not IsNumeric(Multi.Text) OrElse Not IsNumeric(FSB.Text) Then Exit Sub
+        TaktL = Val(Takt.Text)
         MultiL = Multi.Text
         FsbL = FSB.Text
         ' Math.Round rounds halves to even. With FSB 333 and the multiplier read as 9.5, the

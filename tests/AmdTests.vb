@@ -57,6 +57,28 @@ Public Class AmdTests
     End Sub
 
     <Fact>
+    Sub BoxesTypedWhileAnotherIsEmptyOrZeroWaitInsteadOfFailing()
+        Dim f = AmdWindow()
+        TypeInto(f.txtAMDTakt, "2600")
+        Assert.Equal("", f.txtAMDReferenz.Text)
+
+        ' A BE model shows the multiplier button that typing in the multiplier box clicks.
+        f.ComboAMDKern.SelectedItem = "BrisbaneX2"
+        f.ComboBrisbane.SelectedItem = "5000+ BE"
+        f.txtAMDReferenz.Text = ""
+        TypeInto(f.txtAMDMulti, "14")
+        Assert.Equal("2600", f.txtAMDTakt.Text)
+
+        f.txtAMDMulti.Text = ""
+        TypeInto(f.txtAMDReferenz, "200")
+        Assert.Equal("2600", f.txtAMDTakt.Text)
+
+        TypeInto(f.txtAMDMulti, "0")
+        f.cmdAMDTakt.PerformClick()
+        Assert.Equal({"0", "200"}, {f.txtAMDTakt.Text, f.txtAMDReferenz.Text})
+    End Sub
+
+    <Fact>
     Sub LdtMultiplierStepsDownAsTheReferenceClockRises()
         Dim f = AmdWindow()
         TypeInto(f.txtAMDMulti, "10")

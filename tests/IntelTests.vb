@@ -65,6 +65,29 @@ Public Class IntelTests
     End Sub
 
     <Fact>
+    Sub BoxesTypedWhileAnotherIsEmptyOrZeroWaitInsteadOfFailing()
+        Dim f = MainWindow()
+        TypeInto(f.Takt, "1600")
+        TypeInto(f.FSB, "200")
+        Assert.Equal({"1600", "200", ""}, {f.Takt.Text, f.FSB.Text, f.FSBQ.Text})
+
+        f.Takt.Text = ""
+        f.FSB.Text = ""
+        TypeInto(f.Multi, "8")
+        TypeInto(f.FSB, "200")
+        Assert.Equal({"1600", "800"}, {f.Takt.Text, f.FSBQ.Text})
+
+        f.ProzessorName.SelectedItem = "QX9650"
+        f.FSB.Text = ""
+        TypeInto(f.Multi, "10")
+        Assert.Equal("", f.FSB.Text)
+
+        TypeInto(f.FSB, "333")
+        TypeInto(f.Multi, "0")
+        Assert.Equal("0", f.Takt.Text)
+    End Sub
+
+    <Fact>
     Sub RamTypeSetsClockEffectiveClockAndDividerInsideTheWindow()
         Dim f = MainWindow()
         f.ProzessorName.SelectedItem = "E6850"
