@@ -54,6 +54,8 @@ Public Class TDPForm
         ' Points become commas because CDbl parses with the current culture's separators.
         Me.txtSpannungNormal.Text = Replace(Me.txtSpannungNormal.Text, ".", ",")
         Me.txtOCSpannung.Text = Replace(Me.txtOCSpannung.Text, ".", ",")
+        If Not IsNumeric(Me.txtOCSpannung.Text) OrElse Not IsNumeric(Me.txtOCTakt.Text) OrElse Not IsNumeric(Me.txtTDPNormal.Text) OrElse
+            Not IsNumeric(Me.txtSpannungNormal.Text) OrElse Not IsNumeric(Me.txtTaktNormal.Text) Then Exit Sub
 
         ' Scales the stock rating by clock ratio and squared voltage ratio, then rounds to whole
         ' watts. Example: 95 W at 3000 and 1.2 V, run at 3600 and 1.32 V, gives 95 × 1.2 × 1.21 =

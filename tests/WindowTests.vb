@@ -87,6 +87,10 @@ Public Class WindowTests
 
         t.cmdTDPberechnen.PerformClick()
         Assert.Equal("138", t.txtOCTDP.Text)
+
+        t.txtOCSpannung.Text = ""
+        t.cmdTDPberechnen.PerformClick()
+        Assert.Equal("138", t.txtOCTDP.Text)
     End Sub
 
 End Class
