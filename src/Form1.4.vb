@@ -102,9 +102,9 @@ Partial Friend Class Form1
             'BrisbaneX2
             If ComboBrisbane.SelectedItem = "3600+" Then
                 txtAMDTakt.Text = "1900"
-                ' Multipliers are written with a comma as the decimal mark, in the same style as
-                ' the clock and VID texts.
-                txtAMDMulti.Text = "9,5"
+                ' Multipliers are written as numbers, so the text takes the current culture's
+                ' decimal mark, which the calculations read.
+                txtAMDMulti.Text = 9.5
                 txtHerstellungsprozess.Text = "65nm"
                 txtTDP.Text = "65W"
                 txtVID.Text = "1,25V-1,35V"
@@ -115,7 +115,7 @@ Partial Friend Class Form1
             End If
             If ComboBrisbane.SelectedItem = "4000+" Then
                 txtAMDTakt.Text = "2100"
-                txtAMDMulti.Text = "10,5"
+                txtAMDMulti.Text = 10.5
                 txtHerstellungsprozess.Text = "65nm"
                 txtTDP.Text = "65W"
                 txtVID.Text = "1,25V-1,35V"
@@ -133,7 +133,7 @@ Partial Friend Class Form1
             End If
             If ComboBrisbane.SelectedItem = "4400+" Then
                 txtAMDTakt.Text = "2300"
-                txtAMDMulti.Text = "11,5"
+                txtAMDMulti.Text = 11.5
                 txtHerstellungsprozess.Text = "65nm"
                 txtTDP.Text = "65W"
                 txtVID.Text = "1,25V-1,35V/1,325V-1,375V"
@@ -151,7 +151,7 @@ Partial Friend Class Form1
             End If
             If ComboBrisbane.SelectedItem = "4800+" Then
                 txtAMDTakt.Text = "2500"
-                txtAMDMulti.Text = "12,5"
+                txtAMDMulti.Text = 12.5
                 txtHerstellungsprozess.Text = "65nm"
                 txtTDP.Text = "65W"
                 txtVID.Text = "1,25V-1,35V/1,325V-1,375V"
@@ -181,7 +181,7 @@ Partial Friend Class Form1
             End If
             If ComboBrisbane.SelectedItem = "5200+" Then
                 txtAMDTakt.Text = "2700"
-                txtAMDMulti.Text = "13,5"
+                txtAMDMulti.Text = 13.5
                 txtHerstellungsprozess.Text = "65nm"
                 txtTDP.Text = "65W"
                 txtVID.Text = "1,25V-1,35V/1,325V-1,375V"
@@ -199,7 +199,7 @@ Partial Friend Class Form1
             End If
             If ComboBrisbane.SelectedItem = "5600+" Then
                 txtAMDTakt.Text = "2900"
-                txtAMDMulti.Text = "14,5"
+                txtAMDMulti.Text = 14.5
                 txtHerstellungsprozess.Text = "65nm"
                 txtTDP.Text = "65W"
                 txtVID.Text = "1,30V-1,35V"
@@ -217,7 +217,7 @@ Partial Friend Class Form1
             End If
             If ComboBrisbane.SelectedItem = "6000+" Then
                 txtAMDTakt.Text = "3100"
-                txtAMDMulti.Text = "15,5"
+                txtAMDMulti.Text = 15.5
                 txtHerstellungsprozess.Text = "65nm"
                 txtTDP.Text = "89W"
                 txtVID.Text = "1,10V-1,40V"

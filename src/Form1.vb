@@ -337,9 +337,9 @@ Partial Class Form1
         If ProzessorName.SelectedItem = "E7200" Then 'Alle Infos von www.google.ch, TSpec von Datenblatt
             EE = 0
             Sperre = 1
-            ' Fractional multipliers are written with a comma as the decimal mark. The numeric
-            ' conversions in RTakt_Click and RFSB_Click read this text under the current culture.
-            Multi.Text = "9,5"
+            ' Fractional multipliers are written as numbers, so the text takes the current culture's
+            ' decimal mark, which the numeric conversions in RTakt_Click and RFSB_Click read.
+            Multi.Text = 9.5
             FSB.Text = "266"
             FSBQ.Text = "1066"
             Takt.Text = "2530"
@@ -384,7 +384,7 @@ Partial Class Form1
         If ProzessorName.SelectedItem = "E8300" Then 'Info von www.cpuworld.com
             EE = 0
             Sperre = 1
-            Multi.Text = "8,5"
+            Multi.Text = 8.5
             FSB.Text = "333"
             FSBQ.Text = "1333"
             Takt.Text = "2830"
@@ -414,7 +414,7 @@ Partial Class Form1
         If ProzessorName.SelectedItem = "E8500" Then 'Info von www.cpuworld.com, TSpec von Datenblatt
             EE = 0
             Sperre = 1
-            Multi.Text = "9,5"
+            Multi.Text = 9.5
             FSB.Text = "333"
             FSBQ.Text = "1333"
             Takt.Text = "3160"
@@ -459,7 +459,7 @@ Partial Class Form1
         If ProzessorName.SelectedItem = "Q9300" Then 'Info von www.cpuworld.com
             EE = 0
             Sperre = 1
-            Multi.Text = "7,5"
+            Multi.Text = 7.5
             FSB.Text = "333"
             FSBQ.Text = "1333"
             Takt.Text = "2500"
@@ -489,7 +489,7 @@ Partial Class Form1
         If ProzessorName.SelectedItem = "Q9550" Then 'Info von www.cpuworld.com
             EE = 0
             Sperre = 1
-            Multi.Text = "8,5"
+            Multi.Text = 8.5
             FSB.Text = "333"
             FSBQ.Text = "1333"
             Takt.Text = "2830"
@@ -564,7 +564,7 @@ Partial Class Form1
         If ProzessorName.SelectedItem = "QX9770" Then 'alle Infos aus Datenblatt/www.google.ch
             EE = 1
             Sperre = 1
-            Multi.Text = "9,5"
+            Multi.Text = 9.5
             FSB.Text = "333"
             FSBQ.Text = "1333"
             Takt.Text = "3200"

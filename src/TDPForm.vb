@@ -51,9 +51,9 @@ Public Class TDPForm
 
     Private Sub cmdTDPberechnen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTDPberechnen.Click
 
-        ' Points become commas because CDbl parses with the current culture's separators.
-        Me.txtSpannungNormal.Text = Replace(Me.txtSpannungNormal.Text, ".", ",")
-        Me.txtOCSpannung.Text = Replace(Me.txtOCSpannung.Text, ".", ",")
+        ' Points become the current culture's decimal mark because CDbl parses with its separators.
+        Me.txtSpannungNormal.Text = Replace(Me.txtSpannungNormal.Text, ".", Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
+        Me.txtOCSpannung.Text = Replace(Me.txtOCSpannung.Text, ".", Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
         If Not IsNumeric(Me.txtOCSpannung.Text) OrElse Not IsNumeric(Me.txtOCTakt.Text) OrElse Not IsNumeric(Me.txtTDPNormal.Text) OrElse
             Not IsNumeric(Me.txtSpannungNormal.Text) OrElse Not IsNumeric(Me.txtTaktNormal.Text) Then Exit Sub
 

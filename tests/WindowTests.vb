@@ -93,4 +93,32 @@ Public Class WindowTests
         Assert.Equal("138", t.txtOCTDP.Text)
     End Sub
 
+    <Fact>
+    Sub UnderAPointCulturePresetMultipliersAndVoltagesKeepTheirDecimals()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Try
+            Dim f = MainWindow()
+            ' 2530 / 9.5
+            f.ProzessorName.SelectedItem = "E7200"
+            Assert.Equal({"9.5", "266", "1064"}, {f.Multi.Text, f.FSB.Text, f.FSBQ.Text})
+
+            f.cmdTDPberechnen.PerformClick()
+            Dim t = WindowsApplication1.My.MyProject.Forms.TDPForm
+            TypeInto(t.txtSpannungNormal, "1.2")
+            TypeInto(t.txtOCSpannung, "1.32")
+            t.cmdTDPberechnen.PerformClick()
+            ' 65 x 1.21 = 78.65
+            Assert.Equal("79", t.txtOCTDP.Text)
+
+            f.optAMD.PerformClick()
+            f.ComboAMDKern.SelectedItem = "BrisbaneX2"
+            f.ComboBrisbane.SelectedItem = "3600+"
+            f.cmdAMDTakt.PerformClick()
+            Assert.Equal({"9.5", "200"}, {f.txtAMDMulti.Text, f.txtAMDReferenz.Text})
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
 End Class
