@@ -212,11 +212,11 @@ Partial Friend Class Form1
         ' If RAM is empty, no divider is chosen and Teiler keeps its text.
         If Not RAM.Text = "" Then
             'Ramergänzung
-            Dim XYZ As Integer
+            Dim Durchlauf As Integer
 
 
             ' Each pass starts again from FSBL and 1:1, so the passes do not build on each other.
-            For XYZ = 0 To 2
+            For Durchlauf = 0 To 2
                 Ramtakt = FSBL
                 Teiler.Text = "1:1"
                 'Rambereich
@@ -228,20 +228,20 @@ Partial Friend Class Form1
                     ' 348 around 333. This downward loop stops on the first, and so the largest,
                     ' candidate not above the window. If even 1:1 is above it, the result stays at
                     ' FSBL.
-                    For XZY = 1 To 8
+                    For i = 1 To 8
                         If Ramtakt > 348 Then
-                            Ramtakt = Teiler677(XZY)
-                            Teiler.Text = Teiler677Bruch(XZY)
+                            Ramtakt = Teiler677(i)
+                            Teiler.Text = Teiler677Bruch(i)
                         End If
                     Next
                     ' The upward loop starts at 1:1 and stops on the smallest candidate not below
                     ' the window. It changes nothing when the first loop already ended at or above
                     ' the lower bound. Example for DDR2-800 with FSBL 333: 333 becomes 399.6 with
                     ' divider 5:6.
-                    For XZY = 8 To 1 Step -1
+                    For i = 8 To 1 Step -1
                         If Ramtakt < 318 Then
-                            Ramtakt = Teiler677(XZY)
-                            Teiler.Text = Teiler677Bruch(XZY)
+                            Ramtakt = Teiler677(i)
+                            Teiler.Text = Teiler677Bruch(i)
 
                         End If
                     Next
@@ -250,16 +250,16 @@ Partial Friend Class Form1
                     Ramtakt = FSBL
                     Teiler.Text = "1:1"
                     Zwischen = FSBL
-                    For XZY = 1 To 8
+                    For i = 1 To 8
                         If Ramtakt > 415 Then
-                            Ramtakt = Teiler800(XZY)
-                            Teiler.Text = Teiler800Bruch(XZY)
+                            Ramtakt = Teiler800(i)
+                            Teiler.Text = Teiler800Bruch(i)
                         End If
                     Next
-                    For XZY = 8 To 1 Step -1
+                    For i = 8 To 1 Step -1
                         If Ramtakt < 385 Then
-                            Ramtakt = Teiler800(XZY)
-                            Teiler.Text = Teiler800Bruch(XZY)
+                            Ramtakt = Teiler800(i)
+                            Teiler.Text = Teiler800Bruch(i)
 
                         End If
                     Next
@@ -268,16 +268,16 @@ Partial Friend Class Form1
                     Ramtakt = FSBL
                     Teiler.Text = "1:1"
                     Zwischen = FSBL
-                    For XZY = 1 To 8
+                    For i = 1 To 8
                         If Ramtakt > 548 Then
-                            Ramtakt = Teiler1066(XZY)
-                            Teiler.Text = Teiler1066Bruch(XZY)
+                            Ramtakt = Teiler1066(i)
+                            Teiler.Text = Teiler1066Bruch(i)
                         End If
                     Next
-                    For XZY = 8 To 1 Step -1
+                    For i = 8 To 1 Step -1
                         If Ramtakt < 518 Then
-                            Ramtakt = Teiler1066(XZY)
-                            Teiler.Text = Teiler1066Bruch(XZY)
+                            Ramtakt = Teiler1066(i)
+                            Teiler.Text = Teiler1066Bruch(i)
 
                         End If
                     Next
@@ -286,16 +286,16 @@ Partial Friend Class Form1
                     Ramtakt = FSBL
                     Teiler.Text = "1:1"
                     Zwischen = FSBL
-                    For XZY = 1 To 8
+                    For i = 1 To 8
                         If Ramtakt > 281 Then
-                            Ramtakt = Teiler533(XZY)
-                            Teiler.Text = Teiler533Bruch(XZY)
+                            Ramtakt = Teiler533(i)
+                            Teiler.Text = Teiler533Bruch(i)
                         End If
                     Next
-                    For XZY = 8 To 1 Step -1
+                    For i = 8 To 1 Step -1
                         If Ramtakt < 251 Then
-                            Ramtakt = Teiler533(XZY)
-                            Teiler.Text = Teiler533Bruch(XZY)
+                            Ramtakt = Teiler533(i)
+                            Teiler.Text = Teiler533Bruch(i)
 
                         End If
                     Next
@@ -304,18 +304,18 @@ Partial Friend Class Form1
                     Ramtakt = FSBL
                     Teiler.Text = "1:1"
                     Zwischen = FSBL
-                    For XZY = 1 To 8
+                    For i = 1 To 8
                         If Ramtakt > 548 Then
                             ' The DDR3 branches use the Teiler533 tables, whose values are the
                             ' same as those of the other tables.
-                            Ramtakt = Teiler533(XZY)
-                            Teiler.Text = Teiler533Bruch(XZY)
+                            Ramtakt = Teiler533(i)
+                            Teiler.Text = Teiler533Bruch(i)
                         End If
                     Next
-                    For XZY = 8 To 1 Step -1
+                    For i = 8 To 1 Step -1
                         If Ramtakt < 518 Then
-                            Ramtakt = Teiler533(XZY)
-                            Teiler.Text = Teiler533Bruch(XZY)
+                            Ramtakt = Teiler533(i)
+                            Teiler.Text = Teiler533Bruch(i)
 
                         End If
                     Next
@@ -324,16 +324,16 @@ Partial Friend Class Form1
                     Ramtakt = FSBL
                     Teiler.Text = "1:1"
                     Zwischen = FSBL
-                    For XZY = 1 To 8
+                    For i = 1 To 8
                         If Ramtakt > 681 Then
-                            Ramtakt = Teiler533(XZY)
-                            Teiler.Text = Teiler533Bruch(XZY)
+                            Ramtakt = Teiler533(i)
+                            Teiler.Text = Teiler533Bruch(i)
                         End If
                     Next
-                    For XZY = 8 To 1 Step -1
+                    For i = 8 To 1 Step -1
                         If Ramtakt < 651 Then
-                            Ramtakt = Teiler533(XZY)
-                            Teiler.Text = Teiler533Bruch(XZY)
+                            Ramtakt = Teiler533(i)
+                            Teiler.Text = Teiler533Bruch(i)
 
                         End If
                     Next
@@ -342,16 +342,16 @@ Partial Friend Class Form1
                     Ramtakt = FSBL
                     Teiler.Text = "1:1"
                     Zwischen = FSBL
-                    For XZY = 1 To 8
+                    For i = 1 To 8
                         If Ramtakt > 815 Then
-                            Ramtakt = Teiler533(XZY)
-                            Teiler.Text = Teiler533Bruch(XZY)
+                            Ramtakt = Teiler533(i)
+                            Teiler.Text = Teiler533Bruch(i)
                         End If
                     Next
-                    For XZY = 8 To 1 Step -1
+                    For i = 8 To 1 Step -1
                         If Ramtakt < 785 Then
-                            Ramtakt = Teiler533(XZY)
-                            Teiler.Text = Teiler533Bruch(XZY)
+                            Ramtakt = Teiler533(i)
+                            Teiler.Text = Teiler533Bruch(i)
 
                         End If
                     Next
@@ -360,16 +360,16 @@ Partial Friend Class Form1
                     Ramtakt = FSBL
                     Teiler.Text = "1:1"
                     Zwischen = FSBL
-                    For XZY = 1 To 8
+                    For i = 1 To 8
                         If Ramtakt > 915 Then
-                            Ramtakt = Teiler533(XZY)
-                            Teiler.Text = Teiler533Bruch(XZY)
+                            Ramtakt = Teiler533(i)
+                            Teiler.Text = Teiler533Bruch(i)
                         End If
                     Next
-                    For XZY = 8 To 1 Step -1
+                    For i = 8 To 1 Step -1
                         If Ramtakt < 885 Then
-                            Ramtakt = Teiler533(XZY)
-                            Teiler.Text = Teiler533Bruch(XZY)
+                            Ramtakt = Teiler533(i)
+                            Teiler.Text = Teiler533Bruch(i)
 
                         End If
                     Next

@@ -622,13 +622,13 @@ Partial Class Form1
     Public Sub RTakt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RTakt.Click
         If Not IsNumeric(Takt.Text) OrElse Not IsNumeric(Multi.Text) OrElse CDec(Multi.Text) = 0 Then Exit Sub
 
-        TaktL = (Takt.Text)
-        MultiL = (Multi.Text)
+        TaktL = Takt.Text
+        MultiL = Multi.Text
         ' Example: Takt 1600 and Multi 8 give FSB 200 and FSBQ 800.
-        FsbL = (TaktL / MultiL)
-        FSB.Text = FsbL
+        FSBL = TaktL / MultiL
+        FSB.Text = FSBL
         ' FSBQ is always four times FSB, so 333 gives 1332, not the 1333 the presets write.
-        FSBQ.Text = FsbL * 4
+        FSBQ.Text = FSBL * 4
         ' Called only after FSB and FSBQ hold their new values.
         RAMTeilerAnpassen()
     End Sub
@@ -642,11 +642,11 @@ Partial Class Form1
         If Not IsNumeric(Multi.Text) OrElse Not IsNumeric(FSB.Text) Then Exit Sub
         TaktL = Val(Takt.Text)
         MultiL = Multi.Text
-        FsbL = FSB.Text
+        FSBL = FSB.Text
         ' Math.Round rounds halves to even. With FSB 333 and the multiplier read as 9.5, the
         ' product is 3163.5, and Takt shows 3164.
-        Takt.Text = Math.Round(FsbL * MultiL)
-        FSBQ.Text = FsbL * 4
+        Takt.Text = Math.Round(FSBL * MultiL)
+        FSBQ.Text = FSBL * 4
         RAMTeilerAnpassen()
         ' Rewrites FSB as Takt / Multi, which can differ from the value the user entered once Takt
         ' was rounded (3164 / 9.5 is not 333). It also runs RAMTeilerAnpassen a second time.
